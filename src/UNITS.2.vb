@@ -874,12 +874,12 @@ Partial Module UNITS
         U(5, 7, 1).SF = "g/m" & Chr(178) & " -s" : U(5, 7, 1).LF = "gram/square meter-second" : U(5, 7, 1).SC = 1000
         U(5, 7, 2).SF = "kg/m" & Chr(178) & " -h" : U(5, 7, 2).LF = "kilogram/square meter-hour" : U(5, 7, 2).SC = 3600
         U(5, 7, 3).SF = "kg/m" & Chr(178) & " -s" : U(5, 7, 3).LF = "kilogram/square meter-second" : U(5, 7, 3).SC = 1
-        U(5, 7, 4).SF = "lb/ft" & Chr(178) & " -h" : U(5, 7, 4).LF = "pound/square foot-hour" : U(5, 7, 4).SC = 85429.29180505448
-        U(5, 7, 5).SF = "lb/ft" & Chr(178) & " -s" : U(5, 7, 5).LF = "pound/square foot-second" : U(5, 7, 5).SC = 23.73035883473736
-        U(5, 7, 6).SF = "oz/ft" & Chr(178) & " -h" : U(5, 7, 6).LF = "ounce/square foot-hour" : U(5, 7, 6).SC = 1366868.6688808717
-        U(5, 7, 7).SF = "oz/ft" & Chr(178) & " -s" : U(5, 7, 7).LF = "ounce/square foot-second" : U(5, 7, 7).SC = 379.68574135579775
+        U(5, 7, 4).SF = "lb/ft" & Chr(178) & " -h" : U(5, 7, 4).LF = "pound/square foot-hour" : U(5, 7, 4).SC = 737.338117041078
+        U(5, 7, 5).SF = "lb/ft" & Chr(178) & " -s" : U(5, 7, 5).LF = "pound/square foot-second" : U(5, 7, 5).SC = 0.20481614362252168
+        U(5, 7, 6).SF = "oz/ft" & Chr(178) & " -h" : U(5, 7, 6).LF = "ounce/square foot-hour" : U(5, 7, 6).SC = 11797.409872657248
+        U(5, 7, 7).SF = "oz/ft" & Chr(178) & " -s" : U(5, 7, 7).LF = "ounce/square foot-second" : U(5, 7, 7).SC = 3.277058297960347
         U(5, 7, 8).SF = "tonne/m" & Chr(178) & " -h" : U(5, 7, 8).LF = "tonne/square meter-hour" : U(5, 7, 8).SC = 3.6
-        U(5, 7, 9).SF = "ton/ft" & Chr(178) & " -h" : U(5, 7, 9).LF = "ton/square foot-hour" : U(5, 7, 9).SC = 42.714645902527245
+        U(5, 7, 9).SF = "ton/ft" & Chr(178) & " -h" : U(5, 7, 9).LF = "ton/square foot-hour" : U(5, 7, 9).SC = 0.36866905852053905
         U(5, 8, 0).SF = "kg/kg d. p." : U(5, 8, 0).LF = "kilogram water/kilogram dry product" : U(5, 8, 0).SC = 1
         U(5, 8, 1).SF = "kg/kg w. p." : U(5, 8, 1).LF = "kilogram water/kilogram wet product" : U(5, 8, 1).SC = 0.5
         U(5, 8, 2).SF = "% d. b." : U(5, 8, 2).LF = "percent dry basis" : U(5, 8, 2).SC = 100
