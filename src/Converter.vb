@@ -7,6 +7,9 @@ Imports System.Linq
 Partial Friend Class Converter
     Inherits System.Windows.Forms.Form
 
+    ' The first commit gives no trial period; this is the one figure it rests on.
+    Private Const Trial_Period_Days As Integer = 30
+
     Public Sub Initialize_Converter()
         With SubListBox
             .Items.Clear()
@@ -34,6 +37,91 @@ Partial Friend Class Converter
         Format_Units()
 
     End Sub  'Initialize_Converter
+
+    Public Sub Convert_Units(ByVal Value As Double, ByVal Orgindex As Integer, ByVal Sbindex As Long, ByVal Ctindex As Long)
+        Dim k As Integer
+        ' X is the value in the category's base unit, the unit whose SC is 1.
+        Dim X As Double = Value / U(Sbindex, Ctindex, Orgindex).SC
+
+        ' Four categories are not plain ratios. Their SC values hold each unit's value where the
+        ' base unit reads 1, so their units are picked by row, in the order of UNITS.2.vb.
+        Select Case Cats(Sbindex, Ctindex)
+            Case "Fuel consumption"
+                ' Rows 0 and 1 are volume per distance; the rest, distance per volume, are reciprocal.
+                If Orgindex > 1 Then X = 1 / (Value * U(Sbindex, Ctindex, Orgindex).SC)
+            Case "Moisture content"
+                ' The base X is kg water/kg dry product; the wet-basis rows hold w = X / (1 + X).
+                Select Case Orgindex
+                    Case 1
+                        X = Value / (1 - Value)
+                    Case 3
+                        X = Value / (100 - Value)
+                    Case 4
+                        X = (100 - Value) / Value
+                End Select
+            Case "Gravity"
+                ' The base is specific gravity; row 0 is Degree API = 141.5 / SG - 131.5.
+                If Orgindex = 0 Then X = 141.5 / (Value + 131.5)
+        End Select
+
+        For k = 0 To 15
+            If U(Sbindex, Ctindex, k).SF <> "" Then
+                Numberval(k) = X * U(Sbindex, Ctindex, k).SC
+                Select Case Cats(Sbindex, Ctindex)
+                    Case "Temperature"
+                        Numberval(k) = Value * Tempscale(Orgindex, k) + Tempoffset(Orgindex, k)
+                    Case "Fuel consumption"
+                        If k > 1 Then Numberval(k) = 1 / (X * U(Sbindex, Ctindex, k).SC)
+                    Case "Moisture content"
+                        Select Case k
+                            Case 1
+                                Numberval(k) = X / (1 + X)
+                            Case 3
+                                Numberval(k) = 100 * X / (1 + X)
+                            Case 4
+                                Numberval(k) = 100 / (1 + X)
+                        End Select
+                    Case "Gravity"
+                        If k = 0 Then Numberval(k) = 141.5 / X - 131.5
+                End Select
+            End If
+        Next k
+    End Sub  'Convert_Units
+
+    Public Sub Format_Units()
+        Dim k As Integer
+        Dim E As Integer
+        Dim M As Double
+        Dim Digits As String = New String("0"c, CInt(Decim))
+
+        With UnitGridView
+            For k = 0 To .Rows.Count - 1
+                If U(Subjindex, Catindex, k).SF = "" Then
+                    .Item(0, k).Value = ""
+                Else
+                    Select Case DisplayFormat
+                        Case "Scientific"
+                            .Item(0, k).Value = Numberval(k).ToString("0." & Digits & "E+00")
+                        Case "Engineering"
+                            ' The exponent is a multiple of 3, so the mantissa runs from 1 to below 1000.
+                            E = 0
+                            If Numberval(k) <> 0 And Not Double.IsInfinity(Numberval(k)) And Not Double.IsNaN(Numberval(k)) Then
+                                E = 3 * CInt(Math.Floor(Math.Log10(Math.Abs(Numberval(k))) / 3))
+                                If Math.Round(Math.Abs(Numberval(k) / 10 ^ E), CInt(Decim)) >= 1000 Then E += 3
+                            End If
+                            M = Numberval(k) / 10 ^ E
+                            .Item(0, k).Value = M.ToString("F" & Decim) & "E" & E.ToString("+00;-00")
+                        Case Else
+                            If TSepOption Then
+                                .Item(0, k).Value = Numberval(k).ToString("N" & Decim)
+                            Else
+                                .Item(0, k).Value = Numberval(k).ToString("F" & Decim)
+                            End If
+                    End Select
+                End If
+            Next k
+        End With
+    End Sub  'Format_Units
 
     Public Sub Converter_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
 
@@ -126,7 +214,7 @@ Partial Friend Class Converter
 
 
     Private Sub Quickmenu_Click()
-        Quickinst.Show()
+        QINST.Show()
     End Sub  'Quickmenu_Click
 
     Private Sub SubListBox_SelectedIndexChanged() Handles SubListBox.SelectedIndexChanged  'Enables unit selection
@@ -148,6 +236,36 @@ Partial Friend Class Converter
         If ConverterHasLoaded Then Catindex = 0
         CatListBox.SelectedIndex = CInt(Catindex)
     End Sub
+
+    Private Sub CatListBox_SelectedIndexChanged() Handles CatListBox.SelectedIndexChanged
+        Dim k As Integer
+
+        Catindex = CatListBox.SelectedIndex
+        Category.Text = CatListBox.Text
+
+        ' Column 1 lists the units, with the long name as the tooltip; rows past the last unit are blank.
+        With UnitGridView
+            For k = 0 To .Rows.Count - 1
+                .Item(1, k).Value = U(Subjindex, Catindex, k).SF
+                .Item(1, k).ToolTipText = U(Subjindex, Catindex, k).LF
+            Next k
+        End With
+
+        ' Unitfinder moves the lists and converts from its own unit.
+        If FindInProgress Then Exit Sub
+
+        Originindex = 0
+        If Cats(Subjindex, Catindex) = "Temperature" Then
+            Originvalue = 0
+        Else
+            Originvalue = 1
+        End If
+
+        Convert_Units(Originvalue, Originindex, Subjindex, Catindex)
+
+        Format_Units()
+        Recolor_Grid(Originindex)
+    End Sub  'CatListBox_SelectedIndexChanged
 
     Private Sub Unitlabel_Keypress()
     End Sub
@@ -224,6 +342,22 @@ Partial Friend Class Converter
             DemoInstallDate = Now
         End If
     End Sub 'Get_Registry_Settings
+
+    Public Function MBSerialNumber() As String
+        ' The board's serial number from WMI. Mono has no WMI and throws NotImplementedException;
+        ' the ID is then empty and the program still starts.
+        Try
+            For Each Board As System.Management.ManagementObject In New System.Management.ManagementObjectSearcher("SELECT SerialNumber FROM Win32_BaseBoard").Get()
+                Return CStr(Board("SerialNumber"))
+            Next
+        Catch ex As NotImplementedException
+        End Try
+        Return ""
+    End Function 'MBSerialNumber
+
+    Public Sub Get_Remaining_Days()
+        Remaining_Days = Trial_Period_Days - Now.Subtract(DemoInstallDate).Days
+    End Sub 'Get_Remaining_Days
 
     Public Sub Save_Registry_Settings()
         My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\Gardefen", "Subjindex", Subjindex)
@@ -572,6 +706,31 @@ Partial Friend Class Converter
 
     Private Sub ToolStripStatusLabel1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripStatusLabel1.Click
 
+    End Sub
+
+    Private Sub BackgroundWorker1_DoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker1.DoWork
+        ' Builds the table that Unitfinder searches: one row for each unit, with its indexes first.
+        Dim Table As New System.Data.DataTable
+        Dim Sb As Integer, Ct As Integer, k As Integer
+
+        With Table.Columns
+            .Add("Subjindex", GetType(Integer))
+            .Add("Catindex", GetType(Integer))
+            .Add("Unitindex", GetType(Integer))
+            .Add("Unitname", GetType(String))
+            .Add("Subject", GetType(String))
+            .Add("Category", GetType(String))
+        End With
+
+        For Sb = 0 To 15
+            For Ct = 0 To 15
+                For k = 0 To 15
+                    If U(Sb, Ct, k).SF <> "" Then Table.Rows.Add(Sb, Ct, k, U(Sb, Ct, k).LF, Subj(Sb), Cats(Sb, Ct))
+                Next k
+            Next Ct
+        Next Sb
+
+        dtUnits = Table
     End Sub
 
     Private Sub BackgroundWorker1_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted

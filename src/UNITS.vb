@@ -10,6 +10,10 @@ Partial Module UNITS
     Public User_Name As String
     Public Serial_Number As String
     Public Access_Type As String
+    Public MotherboardID As String
+    Public LicenseKey As String
+    Public LicenseKeyIsValid As Boolean
+    Public DemoInstallDate As Date
     Public Remaining_Days As Long
     Public Loadflag As Long
     Public KeyIsDown As Boolean

@@ -1,0 +1,2 @@
+Partial Public Class QINST
+End Class
