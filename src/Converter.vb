@@ -156,6 +156,8 @@ Partial Friend Class Converter
             End With
             i += 1
         Loop Until i > 14
+        ' Mono draws the first row a pixel shorter than the rest, too short at 18 to show its text.
+        UnitGridView.Rows(0).Height = 19
 
         Load_Units()
 
