@@ -47,7 +47,7 @@ Partial Class QINST
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(380, 200)
+        Me.ClientSize = New System.Drawing.Size(380, 130)
         Me.Controls.Add(Me.InstructionsTextBox)
         Me.MaximizeBox = False
         Me.MinimizeBox = False
