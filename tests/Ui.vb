@@ -32,7 +32,14 @@ Friend Module Ui
             T.Start()
             Ready.WaitOne()
         End If
-        If Host.InvokeRequired Then Host.Invoke(Work) Else Work()
+        If Not Host.InvokeRequired Then
+            Work()
+            Return
+        End If
+        ' A dialog left open would hold the forms' thread: the test fails instead of waiting on.
+        Dim Done = Host.BeginInvoke(Work)
+        If Not Done.AsyncWaitHandle.WaitOne(TimeSpan.FromSeconds(30)) Then Throw New TimeoutException("The forms' thread is held.")
+        Host.EndInvoke(Done)
     End Sub
 
     Friend Function Run(Of T)(ByVal Work As Func(Of T)) As T
@@ -100,6 +107,7 @@ Friend Module Ui
     ''' </summary>
     Friend Function Answering(ByVal Work As Action, Optional ByVal Answer As Action(Of Form) = Nothing) As List(Of String)
         Dim Captions As New List(Of String)
+        Dim Failure As Exception = Nothing
         Run(Sub()
                 Dim Seen As New HashSet(Of Form)(Application.OpenForms.Cast(Of Form))
                 Dim Ticker As New System.Windows.Forms.Timer With {.Interval = 50}
@@ -110,15 +118,28 @@ Friend Module Ui
                                                         Captions.Add(F.Text)
                                                         F.Close()
                                                     ElseIf Answer IsNot Nothing Then
-                                                        Answer(F)
+                                                        ' Answered after this tick, so that the timer ticks on in the dialogs it
+                                                        ' opens; a failure closes the dialog and is thrown when Work returns.
+                                                        Host.BeginInvoke(New Action(Sub()
+                                                                                        Try
+                                                                                            Answer(F)
+                                                                                        Catch Ex As Exception
+                                                                                            Failure = Ex
+                                                                                            F.Close()
+                                                                                        End Try
+                                                                                    End Sub))
                                                     End If
                                                 End If
                                             Next
                                         End Sub
                 Ticker.Start()
-                Work()
-                Ticker.Dispose()
+                Try
+                    Work()
+                Finally
+                    Ticker.Dispose()
+                End Try
             End Sub)
+        If Failure IsNot Nothing Then Throw New Exception("A dialog's answer failed.", Failure)
         Return Captions
     End Function
 End Module
