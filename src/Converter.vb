@@ -7,7 +7,7 @@ Imports System.Linq
 Partial Friend Class Converter
     Inherits System.Windows.Forms.Form
 
-    ' The first commit gives no trial period; this is the one figure it rests on.
+    ' Days of the trial, counted from the install date.
     Private Const Trial_Period_Days As Integer = 30
 
     Public Sub Initialize_Converter()
