@@ -13,7 +13,7 @@ Public Class LicenseTests
     <Fact>
     Public Sub The_License_dialog_shows_the_trial_and_refuses_keys_it_cannot_check()
         Start()
-        Dim Status, Board, StatusAfter As String
+        Dim Status As String = Nothing, Board As String = Nothing, StatusAfter As String = Nothing
 
         Dim Messages = Answering(Sub() Main.LicenseToolStripMenuItem.PerformClick(),
                                  Sub(Dialog)
@@ -44,7 +44,7 @@ Public Class LicenseTests
         Microsoft.Win32.Registry.SetValue(Key, "Demo210InstallDate", Now.AddDays(-31))
         Start(Keep:=True)
         Assert.Equal(-1L, Global.Gardefen.UNITS.Remaining_Days)
-        Dim Status As String
+        Dim Status As String = Nothing
         Answering(Sub() Main.LicenseToolStripMenuItem.PerformClick(),
                   Sub(Dialog)
                       Status = CType(Dialog, Global.Gardefen.Gardefenfrm).StatusLabel.Text

@@ -30,7 +30,7 @@ Friend Module Ui
             T.IsBackground = True
             T.SetApartmentState(ApartmentState.STA)
             T.Start()
-            Ready.WaitOne()
+            If Not Ready.WaitOne(TimeSpan.FromSeconds(30)) Then Throw New TimeoutException("The forms' thread did not start.")
         End If
         If Not Host.InvokeRequired Then
             Work()
@@ -65,7 +65,9 @@ Friend Module Ui
                                Created.Show()
                                Return Created
                            End Function)
+        Dim Waited = Stopwatch.StartNew()
         Do While Run(Function() Main.BackgroundWorker1.IsBusy)
+            If Waited.Elapsed.TotalSeconds > 30 Then Throw New TimeoutException("The unit table was not built.")
             Thread.Sleep(20)
         Loop
         Return MainForm
