@@ -23,8 +23,8 @@ Partial Public Class DISPFRM
             ThousandSepChbx.Enabled = False
       End Select
 
-      ' Setting SelectedIndex above already ran NumFormatCombo_SelectedIndexChanged, which clears
-      ' TSepOption for Scientific and Engineering, so the box loads unchecked there.
+      ' Setting SelectedIndex above already ran NumFormatCombo_SelectedIndexChanged. The box then
+      ' shows the saved TSepOption, which the dialog changes only on OK.
       ThousandSepChbx.Checked = TSepOption
 
       With Decimcombo
@@ -70,7 +70,6 @@ Partial Public Class DISPFRM
          Case 1, 2
             ThousandSepChbx.Enabled = False
             ThousandSepChbx.Checked = False
-            TSepOption = False
       End Select
    End Sub
 End Class

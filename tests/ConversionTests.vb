@@ -97,6 +97,16 @@ Public Class ConversionTests
 
         Assert.Equal("1,234.50", Grid(0, 6))
         Assert.Equal("Fixed, 2 decimals, separator", Run(Function() Main.NumberFormatStatusLabel.Text))
+
+        ' Cancel keeps the separator, even after a format without one was picked.
+        Answering(Sub() Main.NumberFormatToolStripMenuItem.PerformClick(),
+                  Sub(Dialog)
+                      Dim Format = CType(Dialog, Global.Gardefen.DISPFRM)
+                      Format.NumFormatCombo.SelectedIndex = 1
+                      Format.CancelButton.PerformClick()
+                  End Sub)
+        Enter(6, "1234.5")
+        Assert.Equal("1,234.50", Grid(0, 6))
     End Sub
 
     <Fact>
