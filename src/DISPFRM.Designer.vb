@@ -104,7 +104,7 @@ Partial Class DISPFRM
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.CancelButton = Me.CancelButton
+        MyBase.CancelButton = Me.CancelButton
         Me.ClientSize = New System.Drawing.Size(220, 174)
         Me.Controls.Add(Me.CancelButton)
         Me.Controls.Add(Me.OKButton)

@@ -113,7 +113,7 @@ Partial Class Unitfinder
         '
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.None
         Me.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
-        Me.CancelButton = Me.CancelButton
+        MyBase.CancelButton = Me.CancelButton
         Me.ClientSize = New System.Drawing.Size(570, 326)
         Me.Controls.Add(Me.OKButton)
         Me.Controls.Add(Me.CancelButton)
