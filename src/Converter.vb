@@ -44,7 +44,7 @@ Partial Friend Class Converter
         Dim X As Double = Value / U(Sbindex, Ctindex, Orgindex).SC
 
         ' Four categories are not plain ratios. Their SC values hold each unit's value where the
-        ' base unit reads 1, so their units are picked by row, in the order of UNITS.2.vb.
+        ' base unit reads 1, so their units are picked by row, in the order of UNITS.Load_Units.vb.
         Select Case Cats(Sbindex, Ctindex)
             Case "Fuel consumption"
                 ' Rows 0 and 1 are volume per distance; the rest, distance per volume, are reciprocal.
