@@ -26,7 +26,7 @@ Partial Class Unitfinder
         Me.Button2 = New System.Windows.Forms.Button()
         Me.PromptTextBox = New System.Windows.Forms.TextBox()
         Me.Label1 = New System.Windows.Forms.Label()
-        Me.Button3 = New System.Windows.Forms.Button()
+        Me.ClearButton = New System.Windows.Forms.Button()
         Me.FinderGridview = New System.Windows.Forms.DataGridView()
         Me.CancelButton = New System.Windows.Forms.Button()
         Me.OKButton = New System.Windows.Forms.Button()
@@ -59,14 +59,14 @@ Partial Class Unitfinder
         Me.Label1.TabIndex = 4
         Me.Label1.Text = "Type part or all of the name of the unit:"
         '
-        'Button3
+        'ClearButton
         '
-        Me.Button3.Location = New System.Drawing.Point(496, 23)
-        Me.Button3.Name = "Button3"
-        Me.Button3.Size = New System.Drawing.Size(62, 24)
-        Me.Button3.TabIndex = 6
-        Me.Button3.Text = "Clear"
-        Me.Button3.UseVisualStyleBackColor = True
+        Me.ClearButton.Location = New System.Drawing.Point(496, 23)
+        Me.ClearButton.Name = "ClearButton"
+        Me.ClearButton.Size = New System.Drawing.Size(62, 24)
+        Me.ClearButton.TabIndex = 6
+        Me.ClearButton.Text = "Clear"
+        Me.ClearButton.UseVisualStyleBackColor = True
         '
         'FinderGridview
         '
@@ -118,7 +118,7 @@ Partial Class Unitfinder
         Me.Controls.Add(Me.OKButton)
         Me.Controls.Add(Me.CancelButton)
         Me.Controls.Add(Me.FinderGridview)
-        Me.Controls.Add(Me.Button3)
+        Me.Controls.Add(Me.ClearButton)
         Me.Controls.Add(Me.Label1)
         Me.Controls.Add(Me.PromptTextBox)
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
@@ -137,7 +137,7 @@ Partial Class Unitfinder
     Friend WithEvents Button2 As System.Windows.Forms.Button
     Friend WithEvents PromptTextBox As System.Windows.Forms.TextBox
     Friend WithEvents Label1 As System.Windows.Forms.Label
-    Friend WithEvents Button3 As System.Windows.Forms.Button
+    Friend WithEvents ClearButton As System.Windows.Forms.Button
     Friend WithEvents FinderGridview As System.Windows.Forms.DataGridView
     Friend WithEvents CancelButton As System.Windows.Forms.Button
     Friend WithEvents OKButton As System.Windows.Forms.Button

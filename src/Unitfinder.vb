@@ -58,7 +58,7 @@ Public Class Unitfinder
     Private Sub UnitListBox_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
     End Sub
 
-    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
+    Private Sub ClearButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ClearButton.Click
         '------------------------------------------------------------------------------------------------------------------------------
         ' SUBROUTINE: Causes clear of the text in PromptTextBox upon click action
         '------------------------------------------------------------------------------------------------------------------------------
@@ -67,13 +67,13 @@ Public Class Unitfinder
 
     End Sub
 
-    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CancelButton.Click
+    Private Sub CancelButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CancelButton.Click
         '------------------------------------------------------------------------------------------------------------------------------
         ' SUBROUTINE: Triggers close of UnitFinder (default when click on x)
         '------------------------------------------------------------------------------------------------------------------------------
     End Sub
 
-    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OKButton.Click
+    Private Sub OKButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OKButton.Click
         '------------------------------------------------------------------------------------------------------------------------------
         ' SUBROUTINE: Update Converter form selections for appropriate unit selected from UnitFinder
         '------------------------------------------------------------------------------------------------------------------------------

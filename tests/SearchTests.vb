@@ -15,7 +15,7 @@ Public Class SearchTests
                       For Each Row As DataGridViewRow In Finder.FinderGridview.Rows
                           Names.Add(CStr(Row.Cells(3).Value))
                       Next
-                      Finder.Button3.PerformClick()
+                      Finder.ClearButton.PerformClick()
                       Cleared = Finder.FinderGridview.Rows.Count
                       Finder.CancelButton.PerformClick()
                   End Sub)
