@@ -615,13 +615,9 @@ Partial Friend Class Converter
     End Sub
 
     Private Sub QuickInstructionsToolStripMenuItem_Click_1(ByVal sender As Object, ByVal e As System.EventArgs) Handles QuickInstructionsToolStripMenuItem.Click
-        Dim x As Integer
-        Dim y As Integer
         ' The instructions window opens 200 pixels left of and 100 pixels above the main window,
         ' and can land partly off-screen.
-        x = Left - 200
-        y = Top - 100
-        QINST.Location = New Point(x, y)
+        QINST.Location = New Point(Left - 200, Top - 100)
 
 
         QINST.Show()

@@ -27,11 +27,9 @@ Public Class Unitfinder
         '------------------------------------------------------------------------------------------------------------------------------
         ' SUBROUTINE: Updates program when the prompt text changes
         '------------------------------------------------------------------------------------------------------------------------------
-        Dim oDataView As New System.Data.DataView          'Instantiation
-        oDataView = UNITS.dtUnits.DefaultView             'Assign the units table's default view to dataview
         ' The grid is bound to dtUnits, so filtering its DefaultView filters the grid. Typing
         ' "50%" gives the filter Unitname LIKE '%50[%]%'.
-        oDataView.RowFilter = "Unitname" & " LIKE " & "'%" & EscapeLikeValue(PromptTextBox.Text) & "%'"
+        UNITS.dtUnits.DefaultView.RowFilter = "Unitname" & " LIKE " & "'%" & EscapeLikeValue(PromptTextBox.Text) & "%'"
 
     End Sub
 
