@@ -318,7 +318,7 @@ Partial Friend Class Converter
     Public Sub Get_Default_Settings()
         Subjindex = 3 'if subject is "globaal", opent applicatie in globaal subject
         Catindex = 0
-        DISPLAYFORMAT = "Fixed"
+        DisplayFormat = "Fixed"
         Decim = 4
         TSepOption = False
         LicenseKey = ""
@@ -327,7 +327,7 @@ Partial Friend Class Converter
         ' CLng(Nothing) gives 0, so a missing index value falls back to the first entry.
         Subjindex = CLng(My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\Gardefen", "Subjindex", Nothing))
         Catindex = CLng(My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\Gardefen", "Catindex", Nothing))
-        DISPLAYFORMAT = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\Gardefen", "Displayformat", Nothing)
+        DisplayFormat = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\Gardefen", "Displayformat", Nothing)
         Decim = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\Gardefen", "Decim", Nothing)
         ' When the Separator value is missing, the current TSepOption is kept.
         TSepOption = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\Gardefen", "Separator", TSepOption)
@@ -364,7 +364,7 @@ Partial Friend Class Converter
     Public Sub Save_Registry_Settings()
         My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\Gardefen", "Subjindex", Subjindex)
         My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\Gardefen", "Catindex", Catindex)
-        My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\Gardefen", "Displayformat", DISPLAYFORMAT)
+        My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\Gardefen", "Displayformat", DisplayFormat)
         My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\Gardefen", "Decim", Decim)
         My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\Gardefen", "Separator", TSepOption)
         My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\Gardefen", "XLocation", Left)
@@ -385,7 +385,7 @@ Partial Friend Class Converter
 
         Subjindex = 3 'if subject is "globaal", opent applicatie in globaal subject
         Catindex = 0
-        DISPLAYFORMAT = "Fixed"
+        DisplayFormat = "Fixed"
         Decim = 4
         TSepOption = False
         ' Reset does not clear LicenseKey. The new values reach the registry only when the form
