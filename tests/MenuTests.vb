@@ -1,4 +1,4 @@
-' The jobs coded in the first commit: copy, font, reset, and the settings kept from one start to the next.
+' The Options menu and the grid's copy: copy, font, reset, and the settings kept from one start to the next.
 Public Class MenuTests
     Private Const Key = "HKEY_CURRENT_USER\Software\Gardefen"
 
